@@ -1,29 +1,38 @@
-Imports CALRENOR.SC.WCF
 Imports Xunit
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)> 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Opens the program's screens as the main window does, against the application-server replacement on
 ''' this machine, and answers the modal dialogs that they open.
 ''' </summary>
 Public Module Screens
-    Private server As ServiceModel.ServiceHost
+    Private server As Process
 
-    Public Sub StartServer()
-        If server Is Nothing Then server = BizService.Host(ConfigurationManager.AppSettings("BizServerUrl"))
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If server IsNot Nothing Then StopServer()
     End Sub
 
-    Public Function OpenTariffSearch() As MainForm
-        StartServer()
-        Dim main As New MainForm
-        main.Show()
-        Return main
-    End Function
+    ' The replacement runs in a process of its own, as README starts it.
+    Public Sub StartServer()
+        If server IsNot Nothing Then Exit Sub
+        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1}", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BizServer.exe"), ConfigurationManager.AppSettings("BizServerUrl"))) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub StopServer()
+        server.Kill()
+        server.WaitForExit()
+        server = Nothing
+    End Sub
 
     Public Function Find(Of T As Control)(ByVal screen As Control, ByVal name As String) As T
         Return screen.Controls.Find(name, True).Single()
     End Function
+
+    Public Sub Click(ByVal target As Control, Optional ByVal twice As Boolean = False)
+        GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
 
     ''' <summary>
     ''' Runs action; the first modal dialog it opens is handed to answer, or closed, and its message is returned.
@@ -45,3 +54,38 @@ Public Module Screens
         Return message
     End Function
 End Module
+
+''' <summary>
+''' Tariff Search as the main window opens it at start; closed after each test.
+''' </summary>
+Public MustInherit Class TariffSearchTest
+    Implements IDisposable
+
+    Protected ReadOnly Main As New MainForm
+    Protected ReadOnly Screen As SeaTrf01L
+
+    Protected Sub New()
+        StartServer()
+        Main.Show()
+        Screen = Main.MdiChildren.Single()
+    End Sub
+
+    Protected Function Grid(ByVal name As String) As DataGridView
+        Return Find(Of DataGridView)(Screen, name)
+    End Function
+
+    ' Column 0 of each row that the grid shows.
+    Protected Function Listed(ByVal name As String) As String
+        Return String.Join(",", Grid(name).Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).FormattedValue))
+    End Function
+
+    Protected Function Search(ByVal fromDate As String, ByVal endDate As String) As String
+        Find(Of Control)(Screen, "FROM_DT").Text = fromDate
+        Find(Of Control)(Screen, "END_DT").Text = endDate
+        Return Answering(AddressOf Find(Of Button)(Screen, "btnSearch").PerformClick)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Close()
+    End Sub
+End Class

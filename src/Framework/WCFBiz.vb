@@ -28,7 +28,8 @@ Namespace Global.CALRENOR.SC.WCF
             End If
             Dim factory As New ChannelFactory(Of IBizService)(New BasicHttpBinding With {.MaxReceivedMessageSize = Integer.MaxValue}, ConfigurationManager.AppSettings("BizServerUrl"))
             Try
-                Return factory.CreateChannel().MethodCall(typeName, methodName, data)
+                ' Called off the UI thread's synchronization context, which Mono's HTTP client would wait on.
+                Return Threading.Tasks.Task.Run(Function() factory.CreateChannel().MethodCall(typeName, methodName, data)).GetAwaiter().GetResult()
             Finally
                 factory.Abort()
             End Try
