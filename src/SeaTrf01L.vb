@@ -108,6 +108,7 @@ Public Class SeaTrf01L
             .FROM_DT.Text = Now.AddDays(-6).ToString("yyyyMMdd")
             .END_DT.Text = Now.ToString("yyyyMMdd")
         End With
+        setCodeBoxValues()
     End Sub
 
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click

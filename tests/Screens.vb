@@ -30,8 +30,9 @@ Public Module Screens
         Return screen.Controls.Find(name, True).Single()
     End Function
 
-    Public Sub Click(ByVal target As Control, Optional ByVal twice As Boolean = False)
-        GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    ' Raises a control's event as the user's click, double-click, leaving or key would: OnClick, OnLeave, ...
+    Public Sub Raise(ByVal target As Control, ByVal onEvent As String, Optional ByVal args As EventArgs = Nothing)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {If(args, EventArgs.Empty)})
     End Sub
 
     ''' <summary>

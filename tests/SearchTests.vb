@@ -26,7 +26,7 @@ Public Class SearchTests
     Public Sub ClickingATariffListsItsCharges()
         Search("20261101", "20261231")
         Grid("WG1").CurrentCell = Grid("WG1").Rows(1).Cells(0)
-        Click(Grid("WG1"))
+        Raise(Grid("WG1"), "OnClick")
         Assert.Equal("T2611003", Grid("WG1").Rows(1).Cells(0).Value)
         Assert.Equal("KRINC", Listed("WG2"))
         Assert.Equal("450", Grid("WG2").Rows(0).Cells(6).FormattedValue)
@@ -35,7 +35,7 @@ Public Class SearchTests
     <Fact()> _
     Public Sub AReversedRangeEmptiesBothGridsAndShowsTheServersMessage()
         Search("20261101", "20261231")
-        Click(Grid("WG1"))
+        Raise(Grid("WG1"), "OnClick")
         Assert.NotEqual("", Listed("WG2"))
         Assert.Equal("The date range is empty or reversed.", Search("20261231", "20261101"))
         Assert.Equal("", Listed("WG1") & Listed("WG2"))
@@ -49,6 +49,6 @@ Public Class SearchTests
 
     <Fact()> _
     Public Sub ClickingWithNoListAsksForASearchFirst()
-        Assert.Equal("Search fisrt!", Answering(Sub() Click(Grid("WG1"))))
+        Assert.Equal("Search fisrt!", Answering(Sub() Raise(Grid("WG1"), "OnClick")))
     End Sub
 End Class
