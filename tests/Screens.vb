@@ -36,18 +36,21 @@ Public Module Screens
     End Sub
 
     ''' <summary>
-    ''' Runs action; the first modal dialog it opens is handed to answer, or closed, and its message is returned.
+    ''' Runs action; the first modal dialog that it opens is handed to answer, each other one is closed. The
+    ''' last one's message is returned.
     ''' </summary>
     Public Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As String
         Dim message As String = Nothing
+        Dim last As Form = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                                   If dialog Is Nothing Then Exit Sub
-                                   timer.Stop()
+                                   If dialog Is Nothing OrElse dialog Is last Then Exit Sub
+                                   last = dialog
                                    Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                    message = If(text Is Nothing, dialog.Text, text.GetValue(dialog))
                                    If answer Is Nothing Then dialog.Close() Else answer(dialog)
+                                   answer = Nothing
                                End Sub
         timer.Start()
         action()
