@@ -21,8 +21,8 @@ Namespace Global.CALRENOR.SC.WCF
                 data = New DataSet
                 Dim table = data.Tables.Add("ARGS")
                 Dim values As Object() = args
-                For Each value In values
-                    table.Columns.Add("ARG" & table.Columns.Count)
+                For i = 0 To values.Length - 1
+                    table.Columns.Add("ARG" & i)
                 Next
                 table.Rows.Add(values)
             End If
