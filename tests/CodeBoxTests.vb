@@ -18,8 +18,9 @@ Public Class CodeBoxTests
         Assert.Equal("USLAX", Find(Of Control)(Screen, "DPT_AR_CD").Text)
         Assert.Null(Enter("DEST_CD", "KRSEL"))
         Assert.Equal("SEOUL", Find(Of Control)(Screen, "DEST_NM").Text)
-        Assert.Equal("Code KRPUS was not found.", Enter("DEST_CD", "KRPUS"))
         Assert.Null(Enter("DEST_CD", ""))
+        Assert.Equal("", Find(Of Control)(Screen, "DEST_NM").Text)
+        Assert.Equal("Code KRPUS was not found.", Enter("DEST_CD", "KRPUS"))
     End Sub
 
     <Fact()> _

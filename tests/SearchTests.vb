@@ -30,6 +30,7 @@ Public Class SearchTests
         Assert.Equal("T2611003", Grid("WG1").Rows(1).Cells(0).Value)
         Assert.Equal("KRINC", Listed("WG2"))
         Assert.Equal("450", Grid("WG2").Rows(0).Cells(6).FormattedValue)
+        Assert.Equal("Loading Amount", Grid("WG2").Columns(0).HeaderText & " " & Grid("WG2").Columns(6).HeaderText)
     End Sub
 
     <Fact()> _
