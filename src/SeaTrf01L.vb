@@ -116,6 +116,8 @@ Public Class SeaTrf01L
     End Sub
 
     Private Sub WG1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles WG1.DoubleClick
+        ' With no rows there is no focused row to open; the click before this already asks for a search.
+        If GV1.RowCount = 0 Then Exit Sub
         Dim tariffNo As String = GV1.GetRowCellValue(GV1.FocusedRowHandle, "TRF_NO").ToString()
 
         Dim parent As IMainForm = Me.MdiParent

@@ -20,6 +20,12 @@ Public Class EditorTests
     End Sub
 
     <Fact()> _
+    Public Sub DoubleClickingTheEmptyListOpensNoEditor()
+        Raise(Grid("WG1"), "OnDoubleClick")
+        Assert.Empty(Main.MdiChildren.OfType(Of SeaStf01M)())
+    End Sub
+
+    <Fact()> _
     Public Sub AnUnknownScreenOrTariffNumberIsRefused()
         Assert.Null(Main.NavigateTo("SeaXxx01M", NavigatedWindowModes.ReturnNewInstance, True))
         Dim editor As SeaStf01M = Main.NavigateTo("SeaStf01M", NavigatedWindowModes.ReturnNewInstance, True)

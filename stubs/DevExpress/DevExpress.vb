@@ -85,7 +85,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
+        ' Nothing for a handle with no row, such as the focused row of an empty list.
         Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String) As Object
+            If rowHandle < 0 OrElse rowHandle >= RowCount Then Return Nothing
             Return CType(GridControl.Rows(rowHandle).DataBoundItem, DataRowView)(fieldName)
         End Function
 
